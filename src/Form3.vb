@@ -66,7 +66,7 @@ Public Class Form3
         End If
 
         If Label5.Text = "Auto-Cleaning Off" Then
-            My.Forms.Form5.Timer1.Stop()
+            My.Forms.Form1.Timer1.Stop()
         End If
     End Sub
 
