@@ -18,7 +18,6 @@ Public Class Form3
             My.Forms.Form11.Label4.Text = "(Velocizzatore di giochi,Scansione di virus, Defrag registry)Prossimamente...."
             My.Forms.Form5.Label1.Text = "Selezionare un Browser (installato):"
             My.Forms.Form8.Button1.Text = "Pulisci"
-            My.Forms.Form1.Label2.Text = "Lingua:Italiana"
         End If
     End Sub
 
@@ -34,7 +33,6 @@ Public Class Form3
         Me.Text = "tools"
         My.Forms.Form8.Text = "Clean Temp Files"
         My.Forms.Form5.Text = "Select a Browser:"
-        My.Forms.Form11.Text = "Other Functions"
         My.Forms.Form11.Text = "Other Functions :"
         My.Forms.Form11.Label1.Text = "Other Functions :"
         My.Forms.Form11.Label2.Text = "Internet Booster"
@@ -56,7 +54,6 @@ Public Class Form3
         If Label5.Text = "Auto-Cleaning Off" Then
             Label5.Text = "Auto-Cleaning On"
         Else
-            Label5.Text = "Auto-Cleaning On"
             Label5.Text = "Auto-Cleaning Off"
         End If
 
