@@ -1,6 +1,7 @@
 ''' <summary>
-''' One test a job, through the default instances that the program itself shows. Clicks are raised
-''' through the controls' protected On... methods, as a form that is not shown ignores PerformClick.
+''' Tests each window's work through the default instances that the program itself shows. Clicks
+''' are raised through the controls' protected On... methods, as a form that is not shown ignores
+''' PerformClick.
 ''' </summary>
 Public Class FormsTests
 
